@@ -2,6 +2,11 @@ Public Class MDIParent1
 
     Private m_ChildFormNumber As Integer
 
+    Private Sub MDIParent1_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+        Form1.MdiParent = Me
+        Form1.Show()
+    End Sub
+
     Private Sub ShowNewForm(ByVal sender As Object, ByVal e As EventArgs) Handles NewToolStripMenuItem.Click, NewToolStripButton.Click, NewWindowToolStripMenuItem.Click
         Dim ChildForm As New System.Windows.Forms.Form
         ' Setting MdiParent before Show keeps the child inside this window. Because WindowsMenu is
