@@ -1,5 +1,5 @@
 Public Class Form4
-    Private Sub TextBox1_TextChanged(sender As Object, e As EventArgs) Handles MS.TextChanged
+    Private Sub MS_TextChanged(sender As Object, e As EventArgs) Handles MS.TextChanged
 
     End Sub
 
